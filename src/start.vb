@@ -1,0 +1,17 @@
+Public Class start
+
+    Private Sub start_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim m As main = New main(0)
+        m.Show()
+        ' Hidden, not closed, so this form stays open behind main.
+        Me.Hide()
+    End Sub
+
+    Private Sub start_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+        Dim frm = DirectCast(sender, Control)
+        ' Square sizes are left unchanged.
+        If frm.Size.Height <> frm.Size.Width Then
+            frm.Size = New Size(1024, 768)
+        End If
+    End Sub
+End Class
