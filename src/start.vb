@@ -1,6 +1,7 @@
 Public Class start
 
     Private Sub start_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        subname = InputBox("Please enter your name")
         Dim m As main = New main(0)
         m.Show()
         ' Hidden, not closed, so this form stays open behind main.
