@@ -194,7 +194,7 @@ Partial Class main
         'Timer1
         '
         Me.Timer1.Enabled = True
-        Me.Timer1.Interval = 20
+        Me.Timer1.Interval = 1000
         '
         'rt
         '

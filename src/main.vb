@@ -138,7 +138,7 @@ Public Class main
 
             Dim result As DialogResult = MessageBox.Show("Do You Confirm Your Choice?", "Important Question", MessageBoxButtons.YesNo)    'Evitare doppia uscita dalla form
             If result = Windows.Forms.DialogResult.Yes Then
-                ' This holds only before that first tick, because rt starts at 180.
+                ' This holds within the first second, before the first tick, while rt still shows 180.
                 If Val(rt.Text) > 179 Then
                     MessageBox.Show("Please consider about your choice carefully and make your choice again later")
                 Else
@@ -195,8 +195,7 @@ Public Class main
 
     End Sub
     Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ' The first tick fires after the designer's 20 ms. The interval only becomes one second
-        ' here, so the label drops from 180 to 179 almost at once.
+        ' Each tick is one second, so the label shows 180 for the first second.
         Timer1.Interval = 1000
         Me.rt.Text = Val(rt.Text) - 1
         If Val(rt.Text) = 0 Then
