@@ -24,9 +24,9 @@ Public Class main
     Private _Triangle2 As New System.Drawing.Drawing2D.GraphicsPath
 
     Private Sub main_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        Dim p As New Pen(Color.Red, 7.0F)
-        e.Graphics.DrawPath(p, _Triangle)
-
+        Using p As New Pen(Color.Red, 7.0F)
+            e.Graphics.DrawPath(p, _Triangle)
+        End Using
     End Sub
     ''' <summary>
     ''' r is the zero-based problem index, shown to the participant as r + 1.
@@ -141,6 +141,9 @@ Public Class main
                 ' This holds within the first second, before the first tick, while rt still shows 180.
                 If Val(rt.Text) > 179 Then
                     MessageBox.Show("Please consider about your choice carefully and make your choice again later")
+                ElseIf Val(rt.Text) <= 0 Then
+                    ' The time-out has already written the default and opened the next problem.
+                    Me.Close()
                 Else
                     '*****************stampa in accesso e registrazione parametri****************
                     Me.Close()

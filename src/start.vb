@@ -4,8 +4,9 @@ Public Class start
         subname = InputBox("Please enter your name")
         Dim m As main = New main(0)
         m.Show()
-        ' Hidden, not closed, so this form stays open behind main.
-        Me.Hide()
+        ' Hidden, not closed, so this form stays open behind main. The hide waits until Load is
+        ' over, as Show makes the form visible again after Load.
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Hide))
     End Sub
 
     Private Sub start_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize

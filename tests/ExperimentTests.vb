@@ -79,6 +79,8 @@ Public Class ExperimentTests
         Using Answer(DialogResult.OK, "starter")
             Dim s As New start
             s.Show()
+            Application.DoEvents()
+            Assert.False(s.Visible)
         End Using
         Assert.Equal("starter", subname)
         Assert.Equal("2", Problem(1).d11.Text)
@@ -120,9 +122,12 @@ Public Class ExperimentTests
     Public Sub TheCountdownEndingRecordsTheDefault()
         Dim m = Open("sleeper", 0)
         m.rt.Text = "1"
-        m.Timer1_Tick(Nothing, EventArgs.Empty)
+        ' The last second ends while the confirmation is open, and the Yes comes too late.
+        m.Timer1.Interval = 10
+        Choose(m, 20, 30, DialogResult.Yes)
         Assert.Equal(New Object() {0.0, 0.0, 10.8, 10.8, 10.8}, Answers(CopyOf("sleeper"), 1))
-        Assert.NotNull(Problem(2))
+        Assert.Single(Application.OpenForms.OfType(Of main)(), Function(f) f.pr.Text = "2")
+        Assert.False(m.Visible)
     End Sub
 
     <Fact>
