@@ -75,12 +75,12 @@ Public Class main
         da = New OleDbDataAdapter(sql, con)
         da.Fill(ds, "parameters")
         con.Close()
-        MaxRows = CInt(ds.Tables("parameters").Rows.Count)
+        MaxRows = ds.Tables("parameters").Rows.Count
         sql1 = "Select * From payofftable"
         da1 = New OleDbDataAdapter(sql1, con1)
         da1.Fill(ds1, "parameters")
         con1.Close()
-        MaxRows1 = CInt(ds1.Tables("parameters").Rows.Count)
+        MaxRows1 = ds1.Tables("parameters").Rows.Count
         Timer1.Start()
 
         '************definizione triangolo formato dalle linee guida***************
@@ -132,7 +132,6 @@ Public Class main
     End Sub
 
     Private Sub main_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDoubleClick
-        Dim table As New DataTable
         ' This uses edw (100), the same bound as the literal in MouseMove.
         If c1 >= 0 And c2 >= 0 And c1 + c2 <= edw Then
 
