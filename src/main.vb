@@ -112,15 +112,15 @@ Public Class main
         c2 = CInt((705 - e.Y) / 7)
 
         '**********************visualizzazione variabili****************************************
-        If c1 >= 0 And c2 >= 0 And c1 + c2 <= 100 Then
+        If c1 >= 0 And c2 >= 0 And c1 + c2 <= edw Then
             Me.Label2.Text = c1
             Me.Label3.Text = c2
             Me.Label5.Text = (edw - c1 - c2)
             ' Coefficients come from the master table (ds), never from the participant copy. Cash
-            ' is 100 - c1 - c2 and earns one per unit.
-            Me.p1.Text = c1 * (ds.Tables("parameters").Rows(inc).Item(1)) + c2 * (ds.Tables("parameters").Rows(inc).Item(4)) + 100 - c1 - c2
-            Me.p2.Text = c1 * (ds.Tables("parameters").Rows(inc).Item(2)) + c2 * (ds.Tables("parameters").Rows(inc).Item(5)) + 100 - c1 - c2
-            Me.p3.Text = c1 * (ds.Tables("parameters").Rows(inc).Item(3)) + c2 * (ds.Tables("parameters").Rows(inc).Item(6)) + 100 - c1 - c2
+            ' is edw - c1 - c2 and earns one per unit.
+            Me.p1.Text = c1 * (ds.Tables("parameters").Rows(inc).Item(1)) + c2 * (ds.Tables("parameters").Rows(inc).Item(4)) + edw - c1 - c2
+            Me.p2.Text = c1 * (ds.Tables("parameters").Rows(inc).Item(2)) + c2 * (ds.Tables("parameters").Rows(inc).Item(5)) + edw - c1 - c2
+            Me.p3.Text = c1 * (ds.Tables("parameters").Rows(inc).Item(3)) + c2 * (ds.Tables("parameters").Rows(inc).Item(6)) + edw - c1 - c2
         Else
             Me.Label2.Text = ""
             Me.Label3.Text = ""
@@ -132,7 +132,7 @@ Public Class main
     End Sub
 
     Private Sub main_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDoubleClick
-        ' This uses edw (100), the same bound as the literal in MouseMove.
+        ' The same bound as in MouseMove.
         If c1 >= 0 And c2 >= 0 And c1 + c2 <= edw Then
 
             Dim result As DialogResult = MessageBox.Show("Do You Confirm Your Choice?", "Important Question", MessageBoxButtons.YesNo)    'Evitare doppia uscita dalla form
@@ -156,9 +156,9 @@ Public Class main
                     ' The stored value is the payoff divided by 12, plus 2.5. For example, c1 20
                     ' and c2 30 with coefficients 2 and 1.5 give 40 + 45 + 50 = 135, which is
                     ' stored as 13.75. Timeouts store a fixed 10.8 instead.
-                    ds1.Tables("parameters").Rows(inc).Item(10) = ((c1 * (ds.Tables("parameters").Rows(inc).Item(1)) + c2 * (ds.Tables("parameters").Rows(inc).Item(4)) + 100 - c1 - c2) / 12 + 2.5)
-                    ds1.Tables("parameters").Rows(inc).Item(11) = ((c1 * (ds.Tables("parameters").Rows(inc).Item(2)) + c2 * (ds.Tables("parameters").Rows(inc).Item(5)) + 100 - c1 - c2) / 12 + 2.5)
-                    ds1.Tables("parameters").Rows(inc).Item(12) = ((c1 * (ds.Tables("parameters").Rows(inc).Item(3)) + c2 * (ds.Tables("parameters").Rows(inc).Item(6)) + 100 - c1 - c2) / 12 + 2.5)
+                    ds1.Tables("parameters").Rows(inc).Item(10) = ((c1 * (ds.Tables("parameters").Rows(inc).Item(1)) + c2 * (ds.Tables("parameters").Rows(inc).Item(4)) + edw - c1 - c2) / 12 + 2.5)
+                    ds1.Tables("parameters").Rows(inc).Item(11) = ((c1 * (ds.Tables("parameters").Rows(inc).Item(2)) + c2 * (ds.Tables("parameters").Rows(inc).Item(5)) + edw - c1 - c2) / 12 + 2.5)
+                    ds1.Tables("parameters").Rows(inc).Item(12) = ((c1 * (ds.Tables("parameters").Rows(inc).Item(3)) + c2 * (ds.Tables("parameters").Rows(inc).Item(6)) + edw - c1 - c2) / 12 + 2.5)
                     da1.Update(ds1, "parameters")
 
                     '**********************richiamo dei parametri successivii succesivi************************************
