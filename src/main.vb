@@ -19,7 +19,7 @@ Public Class main
     Private MaxRows As Integer
     Private MaxRows1 As Integer
     Private appPath As String = Application.StartupPath
-    Private finshexp As New datashow
+    Private finishexp As New datashow
     Private _Triangle As New System.Drawing.Drawing2D.GraphicsPath
     Private _Triangle2 As New System.Drawing.Drawing2D.GraphicsPath
 
@@ -102,7 +102,7 @@ Public Class main
             edw = 100
         Else
             Me.Close()
-            finshexp.Show()
+            finishexp.Show()
         End If
     End Sub
 
@@ -169,7 +169,7 @@ Public Class main
                     Else
                         '*******************passaggio al questionario finale****************************************
                         Me.Close()
-                        finshexp.Show()
+                        finishexp.Show()
                     End If
 
                 End If
@@ -216,7 +216,7 @@ Public Class main
                 Me.Close()
             Else
                 Me.Close()
-                finshexp.Show()
+                finishexp.Show()
             End If
         End If
     End Sub
